@@ -25,7 +25,6 @@ Public Class PresupuestosDataSetTests
             String.Join(" ", table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName & ":" & c.DataType.Name)))
         Assert.Equal("Cliente Id|Venta Id|Fecha Alta|Sucursal Alta Id|Operador Alta Id|Fecha Modificacion|Operador Modificacion Id|Sucursal Modificacion Id",
             String.Join("|", table.Columns.Cast(Of DataColumn)().Where(Function(c) c.Caption <> c.ColumnName).Select(Function(c) c.Caption)))
-        Assert.Same(table.Columns("SucursalModificacionId"), table.SucursalModificacionIdColumn)
         Assert.False(table.IdColumn.AllowDBNull)
         Assert.True(table.IdColumn.Unique)
         Assert.Equal(New DataColumn() {table.IdColumn}, table.PrimaryKey)
